@@ -23,19 +23,23 @@ Public Class AboutWindowTests
         Return form.Controls.Find(controlName, True)(0).Text
     End Function
 
-    ' Raises the control's event (OnClick, OnDoubleClick) as a user does. A timer, ticking inside
-    ' the dialog's message loop, reads the dialog that the event opened and presses its OK.
-    Private Shared Function OpenDialog(control As Control, onEvent As String, textBoxName As String) As (Dialog As Form, Modal As Boolean, Shown As String, ClosedByOk As Boolean)
-        Dim result As (Dialog As Form, Modal As Boolean, Shown As String, ClosedByOk As Boolean) = Nothing
+    ' Raises the control's event (OnClick, OnDoubleClick) as a user does, and checks that it opens a
+    ' modal dialogType that shows the text shown and that its OK closes. A timer, ticking inside the
+    ' dialog's message loop, reads the dialog and presses its OK.
+    Private Shared Sub AssertOpensDialog(control As Control, onEvent As String, dialogType As Type, textBoxName As String, shown As String)
+        Dim dialog As Form = Nothing
+        Dim modal, closedByOk As Boolean
+        Dim text As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 timer.Stop()
-                Dim dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                dialog = Application.OpenForms(Application.OpenForms.Count - 1)
                 Try
-                    result = (dialog, dialog.Modal, TextOf(dialog, textBoxName), False)
+                    modal = dialog.Modal
+                    text = TextOf(dialog, textBoxName)
                     CType(dialog.Controls.Find("cmdOk", True)(0), Button).PerformClick()
-                    result.ClosedByOk = Not dialog.Visible
+                    closedByOk = Not dialog.Visible
                 Finally
                     If dialog.Visible Then dialog.Close()
                 End Try
@@ -43,14 +47,10 @@ Public Class AboutWindowTests
         timer.Start()
         GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
         timer.Dispose()
-        Return result
-    End Function
-
-    Private Shared Sub AssertOpenedAndClosed(opened As (Dialog As Form, Modal As Boolean, Shown As String, ClosedByOk As Boolean), dialogType As Type, shown As String)
-        Assert.IsType(dialogType, opened.Dialog)
-        Assert.True(opened.Modal)
-        Assert.Contains(shown, opened.Shown)
-        Assert.True(opened.ClosedByOk)
+        Assert.IsType(dialogType, dialog)
+        Assert.True(modal)
+        Assert.Contains(shown, text)
+        Assert.True(closedByOk)
     End Sub
 
     <Fact>
@@ -86,8 +86,8 @@ Public Class AboutWindowTests
     <Fact>
     Public Sub LicenseLink_OpensTheAgreement()
         Using about = ShowAbout(Nothing)
-            AssertOpenedAndClosed(OpenDialog(about.Controls.Find("lblUserAgreementLink", True)(0), "OnClick", "txtEULA"),
-                                  GetType(frmEULA), "end-user license agreement of Valdarel Software Manager")
+            AssertOpensDialog(about.Controls.Find("lblUserAgreementLink", True)(0), "OnClick",
+                              GetType(frmEULA), "txtEULA", "end-user license agreement of Valdarel Software Manager")
         End Using
     End Sub
 
@@ -95,8 +95,8 @@ Public Class AboutWindowTests
     Public Sub DeploymentAndCopyright_OpenTheRevisions()
         Using about = ShowAbout(Nothing)
             For Each line In {"lblDeployment", "LblCopyright"}
-                AssertOpenedAndClosed(OpenDialog(about.Controls.Find(line, True)(0), "OnDoubleClick", "txtRevisions"),
-                                      GetType(frmRevisions), "v1.0.0.0")
+                AssertOpensDialog(about.Controls.Find(line, True)(0), "OnDoubleClick",
+                                  GetType(frmRevisions), "txtRevisions", "v1.0.0.0")
             Next
         End Using
     End Sub
